@@ -159,7 +159,7 @@ Friend MustInherit Class Calculator
         Dim LambdaP As Double
 
         Select Case values.PipeType
-            Case PipeTypes.SinglePipe
+            Case PipeTypes.Single
                 Dim sp As SinglePipeType = values.SinglePipe
                 ' r0 is DY less twice D. P is π/4 times (r0² − DE²), the annulus between those
                 ' diameters, and V is π/2 times (r0 + DY).
@@ -185,7 +185,7 @@ Friend MustInherit Class Calculator
                 ' enters only through r in the Sqrt term.
                 uvalue = (12.566370614359172 / (((1 / sp.Lmark) * (Log((4 * H) / (sp.DY / 1000)) + Log(Sqrt(1 + H / r * (H / r))))) + ((1 / Lpur) * Log(r0 / (sp.DE / 1000)))))
 
-            Case PipeTypes.DoublePipe
+            Case PipeTypes.Double
                 Dim dp As DoublePipeType = values.DoublePipe
                 ' Twin types base r on C + DE, whereas the single types use C + DY.
                 r = (dp.C + (dp.DE / 1000)) / 2
@@ -224,7 +224,7 @@ Friend MustInherit Class Calculator
                 EFMsq = 1 / (EFMdp + EFMda + ErOth1 - (ErOth3 / ErOth2))
                 uvalue = 12.566370614359172 * Lpur * EFMsq
 
-            Case PipeTypes.SingleFlexPipe
+            Case PipeTypes.SingleFlex
                 Dim sfp As SingleFlexPipeType = values.SingleFlexPipe
                 ' Same steps as SinglePipe.
                 r = (sfp.C + (sfp.DY / 1000)) / 2
@@ -242,7 +242,7 @@ Friend MustInherit Class Calculator
                 Lpur = purIsolationHeatConductivity(year, tcSyre, tcKväve, tcKoldioxid, tcPentan, values.PTotal, values.PentanAmount, values.My50, Lpur0)      'Lpur0 passas med avsikt hit då metoden vid 0 beräknar och därmed skriver över värdet vid "deklaration"
                 uvalue = (12.566370614359172 / (((1 / sfp.Lmark) * (Log((4 * H) / (sfp.DY / 1000)) + Log(Sqrt(1 + H / r * (H / r))))) + ((1 / Lpur) * Log(r0 / (sfp.DE / 1000)))))
 
-            Case PipeTypes.DoubleFlexPipe
+            Case PipeTypes.DoubleFlex
                 Dim dfp As DoubleFlexPipeType = values.DoubleFlexPipe
                 ' Same steps as DoublePipe, including r taken from C + DE.
                 r = (dfp.C + (dfp.DE / 1000)) / 2
@@ -330,7 +330,7 @@ Friend MustInherit Class Calculator
         Dim meterPrice As Double = 0
 
         Select Case input.PipeType
-            Case ValueCollection.PipeTypes.SinglePipe
+            Case ValueCollection.PipeTypes.Single
                 Dim sp As SinglePipeType = input.SinglePipe
                 Dim diameter As Double = sp.DE
                 ' Price is linear in DE, times 1000. For example, A, Serie 1 and DE 100 give
@@ -401,7 +401,7 @@ Friend MustInherit Class Calculator
                 'Frigör minne
                 sp = Nothing
 
-            Case ValueCollection.PipeTypes.DoublePipe
+            Case ValueCollection.PipeTypes.Double
                 Dim dp As DoublePipeType = input.DoublePipe
                 ' Twin types ignore Serie. The meter price is linear in DY, times 1000 and 1.46.
                 ' For example, B with DY 200 gives 1654, then 2,414,840. D has no constant term.
@@ -431,7 +431,7 @@ Friend MustInherit Class Calculator
                 'Frigör minne
                 dp = Nothing
 
-            Case ValueCollection.PipeTypes.SingleFlexPipe
+            Case ValueCollection.PipeTypes.SingleFlex
                 Dim sfp As SingleFlexPipeType = input.SingleFlexPipe
                 Dim diameter As Double = sfp.DE
                 ' Only Serie 1 and 2 are priced, with the single-pipe coefficients. Serie 3 or 4
@@ -478,7 +478,7 @@ Friend MustInherit Class Calculator
                 'Frigör minne
                 sfp = Nothing
 
-            Case ValueCollection.PipeTypes.DoubleFlexPipe
+            Case ValueCollection.PipeTypes.DoubleFlex
                 Dim dfp As DoubleFlexPipeType = input.DoubleFlexPipe
                 ' Same price lines as DoublePipe.
                 Select Case Left(category, 1)

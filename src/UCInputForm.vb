@@ -18,7 +18,7 @@ Partial Class UCInputForm
                 ' Order form locks DY for manual entry. It also turns both temperature combos into
                 ' DropDownList, so only listed values can be chosen and free typing is no longer
                 ' possible.
-                Case InputModes.OrderForm
+                Case InputModes.Normal
                     ' Tabfields
                     Me.tbSinglePipeDY.ReadOnly = True
                     Me.tbDoublePipeDY.ReadOnly = True
@@ -36,7 +36,7 @@ Partial Class UCInputForm
                     Me.CBSingleFlexPipeSerie.Items.RemoveAt(0)
                     Me.CBDoubleFlexPipeSerie.Items.RemoveAt(0)
 
-                Case InputModes.Calculation
+                Case InputModes.Advanced
                     Me.tbSinglePipeDY.ReadOnly = False
                     Me.tbDoublePipeDY.ReadOnly = False
                     Me.tbSingleFlexPipeDY.ReadOnly = False

@@ -143,7 +143,7 @@ Friend Class UCInputFormPresenter
 
         m_Values.SinglePipe.Serie = serie
         m_Values.SinglePipe.DN = DN
-        ' The stored "mm" figure is divided by 10, so 60.3 becomes 6.03.
+        ' The stored "mm" figure is divided by 10, so the table's tenths of a millimetre, 603, become 60.3 mm.
         m_Values.SinglePipe.DE = CDbl(dimension.Element("mm").Value) / 10
 
         ' If serie matches no case, DY keeps its previous value and C and D below are derived from
@@ -474,7 +474,7 @@ Friend Class UCInputFormPresenter
                                       Where n.Element("DN").Value = DN.ToString).Single
 
         m_Values.DoublePipe.DN = DN
-        ' The database DE is divided by 10 here as well, so 60.3 becomes 6.03.
+        ' The database DE is divided by 10 here as well, so 603 becomes 60.3.
         m_Values.DoublePipe.DE = CDbl(dimension.Element("DE").Value) / 10
         m_Values.DoublePipe.Serie = serie
 
@@ -746,11 +746,11 @@ Friend Class UCInputFormPresenter
 
     Friend Function IsValidDoublePipeC(ByVal value As Double) As Boolean
 
-        ' Uses the DY and DE already stored. For DY 200 and DE 6.03: 0.2 - 2 * 0.00603 = 0.18794.
+        ' Uses the DY and DE already stored. For DY 200 and DE 60.3: 0.2 - 2 * 0.0603 = 0.0794.
         Dim fitSpace As Double = m_Values.DoublePipe.DY / 1000 - 2 * m_Values.DoublePipe.DE / 1000
 
         If value > fitSpace Then
-            ' The limit is rounded to two decimals for display, so 0.18794 is shown as 0.19 while
+            ' The limit is rounded to two decimals for display, so 0.0794 is shown as 0.08 while
             ' the check uses the unrounded value.
             RaiseEvent ClientMessage("Avståndet c är för stort för att få plats i röret." & vbNewLine & _
                         "Välj ett värde minde än " & fitSpace.ToString("0.00") & ".", _
