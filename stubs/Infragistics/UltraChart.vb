@@ -346,7 +346,7 @@ Namespace Infragistics.Win.UltraWinChart
             Next
             If text <> m_TipText Then
                 m_TipText = If(text, "")
-                m_Tip.SetToolTip(Me, m_TipText)
+                If m_TipText = "" Then m_Tip.Hide(Me) Else m_Tip.Show(m_TipText, Me, e.X + 12, e.Y + 12)
             End If
         End Sub
 
