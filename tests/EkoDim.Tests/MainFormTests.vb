@@ -109,4 +109,13 @@ Public Class MainFormTests
         Assert.That(m_Main.mnuOrderForm.Checked, [Is].True)
     End Sub
 
+    <Test>
+    Public Sub AboutDialogOpens()
+        Using about As New frmAbout
+            about.Show(m_Main)
+            Assert.That(about.Visible, [Is].True)
+            Assert.That(about.Text, [Is].EqualTo("Om EkoDim"))
+        End Using
+    End Sub
+
 End Class
