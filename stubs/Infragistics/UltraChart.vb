@@ -73,7 +73,6 @@ Namespace Infragistics.UltraChart.Shared.Events
     Public Class ChartDataEventArgs
         Inherits EventArgs
     End Class
-    Public Delegate Sub ChartDataEventHandler(sender As Object, e As ChartDataEventArgs)
 End Namespace
 
 Namespace Infragistics.Win.UltraWinChart
@@ -192,7 +191,7 @@ Namespace Infragistics.Win.UltraWinChart
         Private ReadOnly m_Tip As New ToolTip
         Private m_TipText As String = ""
 
-        Public Event DataItemOver As ChartDataEventHandler
+        Public Event DataItemOver(sender As Object, e As ChartDataEventArgs)
 
         Public Property ChartType As ChartType
         Public ReadOnly Property Axis As New AxisAppearance
