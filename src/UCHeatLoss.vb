@@ -160,7 +160,7 @@ Friend Class UCHeatLoss
     End Sub
 
     Private Sub cbCalculations_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbCalculations.SelectedIndexChanged
-        If (Me.cbCalculations.SelectedIndex > 0 Or Me.cbCalculations.SelectedItem.ToString() <> "") Then
+        If (Me.cbCalculations.SelectedIndex > 0 Or CStr(Me.cbCalculations.SelectedItem) <> "") Then
             Me.BtnRemoveAll.Enabled = True
             Me.BtnRemove.Enabled = True
             If Me.m_DimensionValues.ContainsKey(Me.cbCalculations.SelectedItem.ToString()) Then

@@ -40,6 +40,32 @@ Public Class HeatLossTests
     End Sub
 
     <Test>
+    Public Sub RemoveTakesTheChosenCalculationOffTheChart()
+        Dim view As New UCHeatLoss
+        Dim window As New Form
+        window.Controls.Add(view)
+        window.Show()
+        Try
+            view.AddCalculation("Active", NewCalculation(ValueCollection.PipeTypes.Single, 100, "Serie 1"))
+            Dim saved As ValueCollection = NewCalculation(ValueCollection.PipeTypes.Double, 50, "Serie 2")
+            saved.FileName = "jämför.ed3"
+            view.cbCalculations.Items.Add(saved.FileName)
+            view.cbCalculations.SelectedIndex = view.cbCalculations.Items.Count - 1
+            view.AddCalculation(view.cbCalculations.Items.Count.ToString(), saved)
+            Assert.That(MainFormTests.ChartRows(view).Rows.Count, [Is].EqualTo(2))
+
+            view.BtnRemove.PerformClick()
+
+            Dim rows As DataTable = MainFormTests.ChartRows(view)
+            Assert.That(rows.Rows.Count, [Is].EqualTo(1))
+            Assert.That(rows.Rows(0)(0).ToString(), Does.Contain("DN 100/"))
+            Assert.That(view.BtnRemove.Enabled, [Is].False)
+        Finally
+            window.Dispose()
+        End Try
+    End Sub
+
+    <Test>
     Public Sub LabelsShowTheYearAndTheValue()
         Dim render As New ChartLabelRender
         Dim axis As New Hashtable From {{"LABEL_RENDER_LOCATION", "Axis"}, {"ITEM_LABEL", "2003-01-01"}}
