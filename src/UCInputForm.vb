@@ -122,10 +122,10 @@ Partial Class UCInputForm
         NewEmptyValues.DoubleFlexPipe.DN = 15
         NewEmptyValues.DoubleFlexPipe.Serie = "Serie 1"
         NewEmptyValues.DoubleFlexPipe.DE = 15
-        NewEmptyValues.DoubleFlexPipe.DY = 77
+        NewEmptyValues.DoubleFlexPipe.DY = 90
         NewEmptyValues.DoubleFlexPipe.H = 0.6
         NewEmptyValues.DoubleFlexPipe.Lmark = 1.5
-        NewEmptyValues.DoubleFlexPipe.D = 2.2
+        NewEmptyValues.DoubleFlexPipe.D = 2.5
 
         ''SingleFLex
         NewEmptyValues.SingleFlexPipe.C = 0.2

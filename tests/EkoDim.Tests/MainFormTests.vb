@@ -110,6 +110,17 @@ Public Class MainFormTests
     End Sub
 
     <Test>
+    Public Sub NewInCalculationModeKeepsTheTwinFlexDistance()
+        m_Main.SetInputMode(UCInputForm.InputModes.Advanced)
+        m_Main.mnuNew.PerformClick()
+
+        m_Main.InputForm.CBDoubleFlexPipeSerie.SelectedIndex = 0
+
+        Assert.That(m_Main.InputForm.Values.DoubleFlexPipe.D, [Is].EqualTo(2.5))
+        Assert.That(CDbl(m_Main.InputForm.tbDoubleFlexPipeD.Value), [Is].EqualTo(2.5))
+    End Sub
+
+    <Test>
     Public Sub AboutDialogOpens()
         Using about As New frmAbout
             about.Show(m_Main)
