@@ -24,12 +24,12 @@ Friend Partial Class UCInputForm
     End Sub
     ''' <summary>
     ''' When typed text fails the presenter's check, e.Cancel keeps focus in the combo and
-    ''' suppresses Validated, so that value never reaches SetTout. CDbl raises InvalidCastException
-    ''' on text that is not a number, including an empty box.
+    ''' suppresses Validated, so that value never reaches SetTout. Text that is not a number,
+    ''' including an empty box, is refused the same way.
     ''' </summary>
     Private Sub cbTout_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles CBTout.Validating
         Dim cb As ComboBox = CType(sender, ComboBox)
-        e.Cancel = Not m_Presenter.IsValidTout(CDbl(cb.Text))
+        e.Cancel = Not IsNumeric(cb.Text) OrElse Not m_Presenter.IsValidTout(CDbl(cb.Text))
     End Sub
     ''' <summary>
     ''' Picking a list item is passed on here at once, and typed text is passed on by the Validated
@@ -76,10 +76,11 @@ Friend Partial Class UCInputForm
     End Sub
     ''' <summary>
     ''' TextChanged fires on every keystroke, so each partial entry is parsed and sent: typing 125
-    ''' sends 1, then 12, then 125. Clearing the box leaves empty text, which CDbl cannot convert.
+    ''' sends 1, then 12, then 125. Text that is not a number yet, such as an empty box or a lone
+    ''' sign, is not sent, so the last number stays.
     ''' </summary>
     Private Sub tbEnergyPrice_TextChanged(sender As System.Object, e As System.EventArgs) Handles TBEnergyPrice.TextChanged
-        If m_OnClickEventsEnabled = False Then Exit Sub
+        If m_OnClickEventsEnabled = False Or Not IsNumeric(TBEnergyPrice.Text) Then Exit Sub
         m_Presenter.SetEnergyPrice(CDbl(TBEnergyPrice.Text))
     End Sub
     ''' <summary>

@@ -61,6 +61,20 @@ Public Class InputFormTests
     End Sub
 
     <Test>
+    Public Sub TypedPriceAndSupplyTemperatureNeedANumber()
+        m_Input.TBEnergyPrice.Text = ""
+        m_Input.TBEnergyPrice.Text = "-"
+        Assert.That(m_Input.Values.EnergyPrice, [Is].EqualTo(0.4))
+        m_Input.TBEnergyPrice.Text = "125"
+        Assert.That(m_Input.Values.EnergyPrice, [Is].EqualTo(125))
+
+        m_Input.InputMode = UCInputForm.InputModes.Advanced
+        m_Input.CBTout.Text = ""
+        Assert.That(m_Window.ValidateChildren(), [Is].False)
+        Assert.That(m_Input.Values.Tout, [Is].EqualTo(85))
+    End Sub
+
+    <Test>
     Public Sub CalculationModeFreesDyAndAddsABlankSerie()
         m_Input.InputMode = UCInputForm.InputModes.Advanced
         Assert.That(m_Input.CBSingePipeSerie.Items(0), [Is].EqualTo(""))
