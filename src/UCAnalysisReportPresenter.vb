@@ -25,6 +25,12 @@ Friend Class UCAnalysisReportPresenter
 
     Friend Sub RemoveCalculation(ByVal key As String)
         m_CalculationValueCollection.Remove(key)
+        ' The view uses row indexes as keys, so the rest are numbered again from 0 in their order.
+        Dim rest As New List(Of ValueCollection)(m_CalculationValueCollection.Values)
+        m_CalculationValueCollection.Clear()
+        For i As Integer = 0 To rest.Count - 1
+            m_CalculationValueCollection.Add(i.ToString, rest(i))
+        Next
         CalculateValues(True)
     End Sub
 

@@ -82,6 +82,26 @@ Public Class MainFormTests
     End Sub
 
     <Test>
+    Public Sub AnalysisRowsStayInStepAfterARemove()
+        Dim report As UCAnalysisReport = m_Main.AnalysisReport
+        m_Main.tabMain.SelectedTab = m_Main.tabAnalysis
+        ' As Jämför does: the new row's index is its key.
+        Dim compare As Action(Of Integer) = Sub(DN) report.AddCalculation(report.LVReports.Items.Count.ToString, NewCalculation(ValueCollection.PipeTypes.Single, DN, "Serie 1"))
+        compare(50)
+        compare(80)
+
+        report.LVReports.Items(1).Selected = True
+        report.BtnRemove.PerformClick()
+        report.LVReports.Items(1).Selected = True
+        Assert.That(report.GBRightCalculation.Text, [Is].EqualTo("Projekt 80"))
+
+        compare(150)
+        Assert.That(report.LVReports.Items.Count, [Is].EqualTo(3))
+        report.LVReports.Items(2).Selected = True
+        Assert.That(report.GBRightCalculation.Text, [Is].EqualTo("Projekt 150"))
+    End Sub
+
+    <Test>
     Public Sub NewGoesBackToTheDefaults()
         m_Main.InputForm.CBLifeSpan.SelectedIndex = m_Main.InputForm.CBLifeSpan.FindStringExact("50")
         Assert.That(m_Main.InputForm.Values.Lifespan, [Is].EqualTo(50))
