@@ -112,7 +112,8 @@ Friend Class UCHeatLoss
             ' so the label is set again after AddDimensionToCollection. That call also reads
             ' SelectedItem, so the selection must happen first.
             Me.cbCalculations.SelectedIndex = cbCalculations.Items.Count() - 1
-            Me.AddCalculation(Me.cbCalculations.Items.Count().ToString(), FileValueCollection)
+            ' A key of its own, as the item count repeats after a removal.
+            Me.AddCalculation(Guid.NewGuid().ToString(), FileValueCollection)
             Me.AddDimensionToCollection(FileValueCollection)
 
             ' The lookup throws if the file name has no entry, so it must run after
