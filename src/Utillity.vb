@@ -32,11 +32,14 @@ Friend MustInherit Class Utillity
 
         objTextReader = New StreamReader(FileName)
 
-        Dim _Values As ValueCollection = CType(xs.Deserialize(objTextReader), ValueCollection)
+        Try
+            Dim _Values As ValueCollection = CType(xs.Deserialize(objTextReader), ValueCollection)
 
-        objTextReader.Close()
-
-        Return _Values
+            Return _Values
+        Finally
+            ' Closed also when Deserialize throws, so the file is not left locked.
+            objTextReader.Close()
+        End Try
 
     End Function
 
