@@ -23,10 +23,9 @@ Friend MustInherit Class Calculator
     Friend Shared Function CalculateUValues(ByVal input As ValueCollection) As CalculatedValues
         Dim values As New CalculatedValues With {.InputValues = input}
         Dim uvalue As Double
-        Dim idx As Integer = 0
         Dim uSum As Double
 
-        For i As Integer = idx To input.Lifespan
+        For i As Integer = 0 To input.Lifespan
             uvalue = CalculateUValue(input, i)
 
             uSum += uvalue
@@ -169,9 +168,9 @@ Friend MustInherit Class Calculator
                 ' m moves TPE from Toutdoor (m 0) to the mean of Tout and Tin (m 1). Both logs
                 ' must be positive, so r0 must exceed DE and 4H must exceed DY.
                 m = 1 / (((sp.Lmark / values.My50) * (Log(r0 / (sp.DE / 1000)) / Log((4 * H) / (sp.DY / 1000))) + 1))
-                P = 0.7853981633974483 * ((r0 ^ 2) - ((sp.DE / 1000) ^ 2))
+                P = PI / 4 * ((r0 ^ 2) - ((sp.DE / 1000) ^ 2))
                 TPE = values.Toutdoor + ((values.Tout + values.Tin) / 2 - values.Toutdoor) * m
-                V = 1.5707963267948966 * (r0 + (sp.DY / 1000))
+                V = PI / 2 * (r0 + (sp.DY / 1000))
                 tcSyre = tc(sp.D / 1000, P, PermeabilityOxygen, TPE, V)
                 tcKväve = tc(sp.D / 1000, P, PermeabilityNitrogen, TPE, V)
                 tcKoldioxid = tc(sp.D / 1000, P, PermeabilityCarbonDioxide, TPE, V)
@@ -183,7 +182,7 @@ Friend MustInherit Class Calculator
                 Lpur = purIsolationHeatConductivity(year, tcSyre, tcKväve, tcKoldioxid, tcPentan, values.PTotal, values.PentanAmount, values.My50, Lpur0)      'Lpur0 passas med avsikt hit då metoden vid 0 beräknar och därmed skriver över värdet vid "deklaration"
                 ' 4π over the sum of a term scaled by 1/Lmark and a term scaled by 1/Lpur. C
                 ' enters only through r in the Sqrt term.
-                uvalue = (12.566370614359172 / (((1 / sp.Lmark) * (Log((4 * H) / (sp.DY / 1000)) + Log(Sqrt(1 + H / r * (H / r))))) + ((1 / Lpur) * Log(r0 / (sp.DE / 1000)))))
+                uvalue = (4 * PI / (((1 / sp.Lmark) * (Log((4 * H) / (sp.DY / 1000)) + Log(Sqrt(1 + H / r * (H / r))))) + ((1 / Lpur) * Log(r0 / (sp.DE / 1000)))))
 
             Case PipeTypes.Double
                 Dim dp As DoublePipeType = values.DoublePipe
@@ -192,9 +191,9 @@ Friend MustInherit Class Calculator
                 r0 = (dp.DY / 1000) - 2 * (dp.D / 1000)
                 H = dp.H + ((dp.DY / 1000) / 2)
                 m = 1 / (((dp.Lmark / values.My50) * (Log(r0 / (dp.DE / 1000)) / Log((4 * H) / (dp.DY / 1000))) + 1))
-                P = 0.7853981633974483 * ((r0 ^ 2) - ((dp.DE / 1000) ^ 2))
+                P = PI / 4 * ((r0 ^ 2) - ((dp.DE / 1000) ^ 2))
                 TPE = values.Toutdoor + ((values.Tout + values.Tin) / 2 - values.Toutdoor) * m
-                V = 1.5707963267948966 * (r0 + (dp.DY / 1000))
+                V = PI / 2 * (r0 + (dp.DY / 1000))
                 ' Twin types pass their own permeability literals instead of the shared fields.
                 tcSyre = tc(dp.D / 1000, P, 0.000000000000000041, TPE, V)
                 tcKväve = tc(dp.D / 1000, P, 0.000000000000000053, TPE, V)
@@ -222,7 +221,7 @@ Friend MustInherit Class Calculator
                 ErOth2 = 1 + ((Aout / (2 * r)) ^ 2) + LambdaP * (A ^ 2)
                 ErOth3 = (Aout / (2 * r) - LambdaP * 2 * Aout * (r ^ 3) / Echo) ^ 2
                 EFMsq = 1 / (EFMdp + EFMda + ErOth1 - (ErOth3 / ErOth2))
-                uvalue = 12.566370614359172 * Lpur * EFMsq
+                uvalue = 4 * PI * Lpur * EFMsq
 
             Case PipeTypes.SingleFlex
                 Dim sfp As SingleFlexPipeType = values.SingleFlexPipe
@@ -231,16 +230,16 @@ Friend MustInherit Class Calculator
                 r0 = (sfp.DY / 1000) - 2 * (sfp.D / 1000)
                 H = sfp.H + ((sfp.DY / 1000) / 2)
                 m = 1 / (((sfp.Lmark / values.My50) * (Log(r0 / (sfp.DE / 1000)) / Log((4 * H) / (sfp.DY / 1000))) + 1))
-                P = 0.7853981633974483 * ((r0 ^ 2) - ((sfp.DE / 1000) ^ 2))
+                P = PI / 4 * ((r0 ^ 2) - ((sfp.DE / 1000) ^ 2))
                 TPE = values.Toutdoor + ((values.Tout + values.Tin) / 2 - values.Toutdoor) * m
-                V = 1.5707963267948966 * (r0 + (sfp.DY / 1000))
+                V = PI / 2 * (r0 + (sfp.DY / 1000))
                 tcSyre = tc(sfp.D / 1000, P, PermeabilityOxygen, TPE, V)
                 tcKväve = tc(sfp.D / 1000, P, PermeabilityNitrogen, TPE, V)
                 tcKoldioxid = tc(sfp.D / 1000, P, PermeabilityCarbonDioxide, TPE, V)
                 tcPentan = tc(sfp.D / 1000, P, PermeabilityCyklopentan, TPE, V)
                 Lpur = purIsolationHeatConductivity(0, tcSyre, tcKväve, tcKoldioxid, tcPentan, values.PTotal, values.PentanAmount, values.My50, Lpur0)
                 Lpur = purIsolationHeatConductivity(year, tcSyre, tcKväve, tcKoldioxid, tcPentan, values.PTotal, values.PentanAmount, values.My50, Lpur0)      'Lpur0 passas med avsikt hit då metoden vid 0 beräknar och därmed skriver över värdet vid "deklaration"
-                uvalue = (12.566370614359172 / (((1 / sfp.Lmark) * (Log((4 * H) / (sfp.DY / 1000)) + Log(Sqrt(1 + H / r * (H / r))))) + ((1 / Lpur) * Log(r0 / (sfp.DE / 1000)))))
+                uvalue = (4 * PI / (((1 / sfp.Lmark) * (Log((4 * H) / (sfp.DY / 1000)) + Log(Sqrt(1 + H / r * (H / r))))) + ((1 / Lpur) * Log(r0 / (sfp.DE / 1000)))))
 
             Case PipeTypes.DoubleFlex
                 Dim dfp As DoubleFlexPipeType = values.DoubleFlexPipe
@@ -249,9 +248,9 @@ Friend MustInherit Class Calculator
                 r0 = (dfp.DY / 1000) - 2 * (dfp.D / 1000)
                 H = dfp.H + ((dfp.DY / 1000) / 2)
                 m = 1 / (((dfp.Lmark / values.My50) * (Log(r0 / (dfp.DE / 1000)) / Log((4 * H) / (dfp.DY / 1000))) + 1))
-                P = 0.7853981633974483 * ((r0 ^ 2) - ((dfp.DE / 1000) ^ 2))
+                P = PI / 4 * ((r0 ^ 2) - ((dfp.DE / 1000) ^ 2))
                 TPE = values.Toutdoor + ((values.Tout + values.Tin) / 2 - values.Toutdoor) * m
-                V = 1.5707963267948966 * (r0 + (dfp.DY / 1000))
+                V = PI / 2 * (r0 + (dfp.DY / 1000))
                 tcSyre = tc(dfp.D / 1000, P, 0.000000000000000041, TPE, V)
                 tcKväve = tc(dfp.D / 1000, P, 0.000000000000000053, TPE, V)
                 tcKoldioxid = tc(dfp.D / 1000, P, 0.00000000000000055, TPE, V)
@@ -272,7 +271,7 @@ Friend MustInherit Class Calculator
                 ErOth2 = 1 + ((Aout / (2 * r)) ^ 2) + LambdaP * (A ^ 2)
                 ErOth3 = (Aout / (2 * r) - LambdaP * 2 * Aout * (r ^ 3) / Echo) ^ 2
                 EFMsq = 1 / (EFMdp + EFMda + ErOth1 - (ErOth3 / ErOth2))
-                uvalue = 12.566370614359172 * Lpur * EFMsq
+                uvalue = 4 * PI * Lpur * EFMsq
 
         End Select
 

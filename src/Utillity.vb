@@ -33,9 +33,7 @@ Friend MustInherit Class Utillity
         objTextReader = New StreamReader(FileName)
 
         Try
-            Dim _Values As ValueCollection = CType(xs.Deserialize(objTextReader), ValueCollection)
-
-            Return _Values
+            Return CType(xs.Deserialize(objTextReader), ValueCollection)
         Finally
             ' Closed also when Deserialize throws, so the file is not left locked.
             objTextReader.Close()
