@@ -28,13 +28,13 @@ Friend Class UCEconomyReport
             ' This must be False, or the per-cell ForeColor set below is ignored and the row style
             ' is used.
             item.UseItemStyleForSubItems = False
-            item.SubItems.Add(FormatNumber(ResultValues.EnergySavings, 0) & "")
+            item.SubItems.Add(FormatNumber(ResultValues.EnergySavings, 0))
             ' Money values are shown in thousands with no decimals. For example, 45600 becomes
             ' "46". Energy savings are not scaled.
-            item.SubItems.Add(FormatNumber(ResultValues.EnergySavingsInMoney / 1000, 0) & "")
-            item.SubItems.Add(FormatNumber(ResultValues.CostIncreaseBasedOnCatalog / 1000, 0) & "")
-            item.SubItems.Add(FormatNumber(ResultValues.TotalCost / 1000, 0) & "")
-            item.SubItems.Add(FormatNumber(ResultValues.Result / 1000, 0) & "")
+            item.SubItems.Add(FormatNumber(ResultValues.EnergySavingsInMoney / 1000, 0))
+            item.SubItems.Add(FormatNumber(ResultValues.CostIncreaseBasedOnCatalog / 1000, 0))
+            item.SubItems.Add(FormatNumber(ResultValues.TotalCost / 1000, 0))
+            item.SubItems.Add(FormatNumber(ResultValues.Result / 1000, 0))
             ' Items.Add appends, so the last item is the one just added.
             LVReports.Items(LVReports.Items.Count - 1).Selected = False
             If ResultValues.Result > 0 Then
@@ -77,7 +77,7 @@ Friend Class UCEconomyReport
             LblRightIntrest.Text = .Interest.ToString
             LblRightEnergiprisutveckling.Text = .EnergyPriceDevelopment.ToString
             LblRightEnergyPrice.Text = .EnergyPrice.ToString
-            LblRightDeltaT.Text = m_Presenter.GetDetlaT(Values).ToString
+            LblRightDeltaT.Text = m_Presenter.GetDeltaT(Values).ToString
         End With
     End Sub
 
@@ -145,7 +145,7 @@ Friend Class UCEconomyReport
         LblLeftIntrest.Text = Values.Interest.ToString
         LblLeftEnergiprisutveckling.Text = Values.EnergyPriceDevelopment.ToString
         LblLeftEnergyPrice.Text = Values.EnergyPrice.ToString
-        LblLeftDeltaT.Text = m_Presenter.GetDetlaT(Values).ToString
+        LblLeftDeltaT.Text = m_Presenter.GetDeltaT(Values).ToString
 
         LblRightCustomer.Text = ""
         LblRightPipeType.Text = ""

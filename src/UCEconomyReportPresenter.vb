@@ -21,7 +21,7 @@ Friend Class UCEconomyReportPresenter
         RaiseEvent SelectedReportChanged(m_CalculationValueCollection(index))
     End Sub
 
-    Friend Function GetDetlaT(ByVal values As ValueCollection) As Double
+    Friend Function GetDeltaT(ByVal values As ValueCollection) As Double
         Return Calculator.CalculateDeltaT(values)
     End Function
 

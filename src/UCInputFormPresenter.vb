@@ -1002,7 +1002,7 @@ Friend Class UCInputFormPresenter
 
 #End Region
 
-#Region "Rong"
+#Region "ComboValues"
 
     Friend Function GetMy50Values() As List(Of String)
 
